@@ -72,7 +72,7 @@ Partial Public Class Form1
     Private Sub tempParticle_CheckedChanged(sender As Object, e As EventArgs) Handles tempParticle.CheckedChanged
         EnableAdj(Me, "Particle")
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         'Open jkl for Based on
         OpenFileDialog1.Title = "Select JKL File"
         OpenFileDialog1.Filter = "(JKL Files)|*.jkl"
@@ -92,13 +92,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         'clear everything
         Dim yn As Integer = MsgBox("This will reset everything.  You sure?", vbYesNo)
         If yn = vbYes Then ClearEverything(Me)
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         'read template to make a new tpl
         currentWorkingTemplate.Text = GetSingleTemplate(LastJKL, cmbBasedOn.Text)
         ' The chosen template's text goes into the box first, because ReadTemplate works from that
@@ -106,16 +106,16 @@ Partial Public Class Form1
         ReadTemplate(Me, currentWorkingTemplate.Text, LastJKL)
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         'show template
         ShowTemplate(tplPreview, LastJKL, cmbBasedOn.Text)
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         CompileTemplate(Me)
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ' This rereads whatever text is in the box, edited or not, with an empty path in place of
         ' LastJKL.
         ReadTemplate(Me, currentWorkingTemplate.Text, "")
