@@ -93,6 +93,7 @@ Module DisableEnableAdjectives
             .txtExplode.Enabled = True
             .txtFleshHit.Enabled = True
             .txtTrailRadius.Enabled = True
+            .txtTrailRandAngle.Enabled = True
             .txtTrailThing.Enabled = True
             .txtElementSize.Enabled = True
             .txtDamage.Enabled = True
@@ -149,11 +150,31 @@ Module DisableEnableAdjectives
             .txtMaxHeadPitch.Enabled = True
             .txtMaxRotThrust.Enabled = True
             .txtMaxThrust.Enabled = True
+            .txtMaxHealth.Enabled = True
             .txtMinHeadPitch.Enabled = True
             .txtWeapon.Enabled = True
             .txtWeapon2.Enabled = True
         End With
 
+    End Sub
+
+    ''' <summary>
+    ''' Resets the template being edited: name, base, template text, every flag box, type radio and
+    ''' adjective field. The template file location and Saved Templates stay.
+    ''' </summary>
+    Sub ClearEverything(ByRef frm As Form1)
+        frm.tplName.Text = ""
+        frm.txtCurrentBase.Text = ""
+        frm.currentWorkingTemplate.Text = ""
+        For Each page As TabPage In frm.TabControl1.TabPages
+            If page.Text = "Main" Then Continue For
+            For Each ctrl As Control In page.Controls
+                If TypeOf ctrl Is CheckBox Then CType(ctrl, CheckBox).Checked = False
+                If TypeOf ctrl Is RadioButton Then CType(ctrl, RadioButton).Checked = False
+                If TypeOf ctrl Is TextBox Then ctrl.Text = ""
+            Next
+        Next
+        DisableAll(frm)
     End Sub
 
     ''' <summary>
