@@ -933,7 +933,7 @@ Partial Class Form1
         Me.CheckBox57.Name = "CheckBox57"
         Me.CheckBox57.Size = New System.Drawing.Size(241, 21)
         Me.CheckBox57.TabIndex = 30
-        Me.CheckBox57.Tag = "0x200"
+        Me.CheckBox57.Tag = "0x40000"
         Me.CheckBox57.Text = "Will explodes when world floor hit."
         Me.CheckBox57.UseVisualStyleBackColor = True
         '

@@ -129,11 +129,12 @@ Public Class FormTests
         frm.tempWeapon.Checked = True
         Box(frm, "Weapons", "0x1").Checked = True
         Box(frm, "Weapons", "0x400").Checked = True
+        Box(frm, "Weapons", "0x40000").Checked = True
         Box(frm, "Actors", "0x2").Checked = True
         Box(frm, "Physics", "0x200").Checked = True
         frm.txtDamage.Text = "30"
         frm.Button5.PerformClick()
-        Assert.Equal("_new       _base       type=weapon typeflags=0x401 physflags=0x200 damage=30 ", Forms.newTpl.TextBox1.Text)
+        Assert.Equal("_new       _base       type=weapon typeflags=0x40401 physflags=0x200 damage=30 ", Forms.newTpl.TextBox1.Text)
     End Sub
 
     <Fact>
