@@ -167,7 +167,8 @@ Module TemplateWrite
         If mode = 6 Then
             tplList = jklData.Split(delimiter, StringSplitOptions.RemoveEmptyEntries)
             For i As Integer = 0 To tplList.Count - 1
-                oldTpl = (SplitSingleTemplate(tplList(i)))(0)
+                ' A line of only spaces splits to Nothing; it has no name and is kept.
+                oldTpl = (If(SplitSingleTemplate(tplList(i)), {""}))(0)
                 ' If no line has the name, mode 6 adds nothing.
                 If Not oldTpl = tplName Then
                     revisedData = revisedData & tplList(i) + vbCrLf

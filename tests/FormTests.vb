@@ -139,14 +139,16 @@ Public Class FormTests
 
     <Fact>
     Public Sub SaveAppendsNewNameAndReplaceKeepsOthers()
-        Dim frm As Form1 = ShowMain(Chain)
+        Dim frm As Form1 = ShowMain(Chain.Concat({"   "}).ToArray())
         frm.Button5.PerformClick()
+        Forms.newTpl.TextBox1.Text = ""
+        Forms.newTpl.Button1.PerformClick()
         Forms.newTpl.TextBox1.Text = "_new  _base  damage=5"
         Forms.newTpl.Button1.PerformClick()
-        Assert.Equal(Chain.Concat({"_new  _base  damage=5"}), IO.File.ReadAllLines(jkl))
+        Assert.Equal(Chain.Concat({"   ", "_new  _base  damage=5"}), IO.File.ReadAllLines(jkl))
         Assert.Contains("_new", frm.cmbBasedOn.Items.Cast(Of String))
         WriteTemplate("_mid  _base  mass=9", 6)
-        Assert.Equal({Chain(0), "_mid  _base  mass=9", Chain(2), Chain(3), "_new  _base  damage=5"}, IO.File.ReadAllLines(jkl))
+        Assert.Equal({Chain(0), "_mid  _base  mass=9", Chain(2), Chain(3), "   ", "_new  _base  damage=5"}, IO.File.ReadAllLines(jkl))
     End Sub
 
     <Fact>
