@@ -31,7 +31,7 @@ Partial Public Class Form1
     End Sub
 
     Public Sub ShowToolTip(sender As Object, e As System.EventArgs)
-        Dim toolTip1 As ToolTip = New ToolTip
+        Dim toolTip1 As ToolTip = Me.ToolTip1
         toolTip1.AutoPopDelay = 5000
         toolTip1.InitialDelay = 100
         toolTip1.ReshowDelay = 500

@@ -152,6 +152,14 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub HoverShowsTagAsTooltip()
+        Dim frm As Form1 = ShowMain(Chain)
+        Dim lbl As Label = frm.TabControl1.TabPages(0).Controls.OfType(Of Label).First(Function(l) l.Text = "Saved Templates:")
+        GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lbl, {EventArgs.Empty})
+        Assert.Equal(lbl.Tag.ToString, frm.ToolTip1.GetToolTip(lbl))
+    End Sub
+
+    <Fact>
     Public Sub BitWiseTrueWhenAnyBitShared()
         Assert.True(BitWise("0x400", "0x401"))
         Assert.False(BitWise("0x2", "0x401"))
