@@ -31,14 +31,13 @@ Partial Public Class Form1
     End Sub
 
     Public Sub ShowToolTip(sender As Object, e As System.EventArgs)
-        Dim toolTip1 As ToolTip = Me.ToolTip1
-        toolTip1.AutoPopDelay = 5000
-        toolTip1.InitialDelay = 100
-        toolTip1.ReshowDelay = 500
-        toolTip1.ShowAlways = True
+        ToolTip1.AutoPopDelay = 5000
+        ToolTip1.InitialDelay = 100
+        ToolTip1.ReshowDelay = 500
+        ToolTip1.ShowAlways = True
         ' The tooltip text is the control's Tag; sender is an Object, so reading Tag is late bound
         ' and needs Option Strict Off.
-        toolTip1.SetToolTip(sender, sender.tag)
+        ToolTip1.SetToolTip(sender, sender.tag)
     End Sub
     Private Sub tempActor_CheckedChanged(sender As Object, e As EventArgs) Handles tempActor.CheckedChanged
         EnableAdj(Me, "Actor")
