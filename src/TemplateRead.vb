@@ -123,12 +123,10 @@ Module TemplateRead
     ''' </summary>
     Public Function DetermineTplBase(template As Array, tplFile As String) As String
         Dim _type As String
-        Dim t As String = ""
         If template(1) = "none" Then
             _type = template(0)
         Else
-            t = GetSingleTemplate(tplFile, template(1))
-            template = SplitSingleTemplate(t)
+            template = SplitSingleTemplate(GetSingleTemplate(tplFile, template(1)))
             If template Is Nothing Then
                 MsgBox("Unable To determine template base.  No parent template " & _
                    "was found with 'none' as the Base Type.")
@@ -150,10 +148,8 @@ Module TemplateRead
                 Exit Function
             End If
         Next
-        Dim t As String = ""
         While Not (template(1) = "none")
-            t = GetSingleTemplate(tplFile, template(1))
-            template = SplitSingleTemplate(t)
+            template = SplitSingleTemplate(GetSingleTemplate(tplFile, template(1)))
             If template Is Nothing Then
                 MsgBox("Unable To determine template type.  " & _
                     "No parent template was found With 'none' as the Base Type")
@@ -194,8 +190,7 @@ Module TemplateRead
                 Dim key As Integer = spl(i).IndexOf("=")
                 Dim a As String = spl(i).Substring(0, key)
                 If a = "type" Then
-                    Dim b As String = spl(i).Substring(key + 1)
-                    Return b
+                    Return spl(i).Substring(key + 1)
                 End If
             Catch ex As Exception
 

@@ -4,8 +4,7 @@ Module TemplateWrite
     ''' physflags and thingflags, and the non-empty adjectives.
     ''' </summary>
     Public Sub CompileTemplate(ByRef frm As Form1)
-        Dim newTpl As String = ""
-        newTpl = frm.tplName.Text + "       "
+        Dim newTpl As String = frm.tplName.Text + "       "
         newTpl = newTpl + frm.txtCurrentBase.Text + "       "
         Dim tplType As String = ""
         Dim typeFlags As Integer
@@ -95,7 +94,7 @@ Module TemplateWrite
         Next
         ' Always written, as "typeflags=0x0" when nothing is checked or no type radio is selected.
         ' Hex gives uppercase digits with no padding.
-        newTpl = newTpl + " typeflags=0x" + Hex(typeFlags).ToString
+        newTpl = newTpl + " typeflags=0x" + Hex(typeFlags)
         'Physics / Thing
         Dim physFlags As Integer
         Dim thingFlags As Integer
@@ -132,8 +131,8 @@ Module TemplateWrite
             Next
         Next
         ' Unlike typeflags, these are left out entirely when zero.
-        If physFlags > 0 Then newTpl = newTpl + " physflags=0x" + Hex(physFlags).ToString
-        If thingFlags > 0 Then newTpl = newTpl + " thingflags=0x" + Hex(thingFlags).ToString
+        If physFlags > 0 Then newTpl = newTpl + " physflags=0x" + Hex(physFlags)
+        If thingFlags > 0 Then newTpl = newTpl + " thingflags=0x" + Hex(thingFlags)
         newTpl = newTpl + " " + adjstr
         My.Forms.newTpl.TextBox1.Text = newTpl
         My.Forms.newTpl.Show()
@@ -151,7 +150,7 @@ Module TemplateWrite
         x.Close()
 
         ' The first field is the template name used to find the line to replace.
-        Dim tplName As String = (SplitSingleTemplate(newTemplate)(0))
+        Dim tplName As String = SplitSingleTemplate(newTemplate)(0)
 
         Dim oldTpl As String = ""
         ' CR and LF are separate delimiters, and empty entries are removed. So CRLF leaves no
