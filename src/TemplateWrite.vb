@@ -138,11 +138,11 @@ Module TemplateWrite
         My.Forms.newTpl.Show()
     End Sub
     ''' <summary>
-    ''' mode -1 appends. mode 6 replaces every line whose first field equals the new template's
+    ''' mode -1 appends. mode vbYes replaces every line whose first field equals the new template's
     ''' name. Any other mode rewrites the file unchanged except that blank lines are removed.
     ''' </summary>
     Public Sub WriteTemplate(newTemplate As String, mode As Integer)
-        'mode -1 write a new template  'mode 6 replace an old one.
+        'mode -1 write a new template  'mode vbYes replace an old one.
         Dim x As New IO.StreamReader(LastJKL)
         Dim jklData As String = x.ReadToEnd
         ' The reader must be closed before the StreamWriter on the same path opens and truncates
@@ -163,12 +163,12 @@ Module TemplateWrite
             jklData = jklData + vbCrLf + newTemplate
         End If
 
-        If mode = 6 Then
+        If mode = vbYes Then
             tplList = jklData.Split(delimiter, StringSplitOptions.RemoveEmptyEntries)
             For i As Integer = 0 To tplList.Count - 1
                 ' A line of only spaces splits to Nothing; it has no name and is kept.
                 oldTpl = (If(SplitSingleTemplate(tplList(i)), {""}))(0)
-                ' If no line has the name, mode 6 adds nothing.
+                ' If no line has the name, mode vbYes adds nothing.
                 If Not oldTpl = tplName Then
                     revisedData = revisedData & tplList(i) + vbCrLf
                 Else

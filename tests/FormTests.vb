@@ -147,7 +147,7 @@ Public Class FormTests
         Forms.newTpl.Button1.PerformClick()
         Assert.Equal(Chain.Concat({"   ", "_new  _base  damage=5"}), IO.File.ReadAllLines(jkl))
         Assert.Contains("_new", frm.cmbBasedOn.Items.Cast(Of String))
-        WriteTemplate("_mid  _base  mass=9", 6)
+        WriteTemplate("_mid  _base  mass=9", vbYes)
         Assert.Equal({Chain(0), "_mid  _base  mass=9", Chain(2), Chain(3), "   ", "_new  _base  damage=5"}, IO.File.ReadAllLines(jkl))
     End Sub
 
