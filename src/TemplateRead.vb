@@ -122,19 +122,19 @@ Module TemplateRead
     ''' be split.
     ''' </summary>
     Public Function DetermineTplBase(template As Array, tplFile As String) As String
-        Dim _type As String
+        Dim _base As String
         If template(1) = "none" Then
-            _type = template(0)
+            _base = template(0)
         Else
             template = SplitSingleTemplate(GetSingleTemplate(tplFile, template(1)))
             If template Is Nothing Then
                 MsgBox("Unable To determine template base.  No parent template " & _
                    "was found with 'none' as the Base Type.")
             Else
-                _type = template(0)
+                _base = template(0)
             End If
         End If
-        Return _type
+        Return _base
     End Function
     ''' <summary>
     ''' A type adjective on the template itself wins. Otherwise the base chain is followed to the
@@ -187,10 +187,10 @@ Module TemplateRead
             ' A token without "=" makes IndexOf return -1, so Substring throws and the token is
             ' skipped.
             Try
-                Dim key As Integer = spl(i).IndexOf("=")
-                Dim a As String = spl(i).Substring(0, key)
-                If a = "type" Then
-                    Return spl(i).Substring(key + 1)
+                Dim eqPos As Integer = spl(i).IndexOf("=")
+                Dim adj As String = spl(i).Substring(0, eqPos)
+                If adj = "type" Then
+                    Return spl(i).Substring(eqPos + 1)
                 End If
             Catch ex As Exception
 
@@ -228,14 +228,14 @@ Module TemplateRead
             ' A bad token, such as one without "=" or with an unparsable hex flag, is skipped
             ' without a message, and the remaining tokens still load.
             Try
-                Dim key As Integer = t(i).IndexOf("=")
-                Dim a As String = t(i).Substring(0, key)
-                Dim b As String = t(i).Substring(key + 1)
+                Dim eqPos As Integer = t(i).IndexOf("=")
+                Dim adj As String = t(i).Substring(0, eqPos)
+                Dim val As String = t(i).Substring(eqPos + 1)
                 ' Each adjective goes to all three setters; each one returns early for adjectives
                 ' it does not own.
-                SetAdjValue(frm, a, b)
-                SetTypeFlags(frm, tplType, a, b)
-                SetOtherFlags(frm, a, b)
+                SetAdjValue(frm, adj, val)
+                SetTypeFlags(frm, tplType, adj, val)
+                SetOtherFlags(frm, adj, val)
             Catch ex As Exception
 
             End Try

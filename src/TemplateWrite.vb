@@ -143,11 +143,11 @@ Module TemplateWrite
     ''' </summary>
     Public Sub WriteTemplate(newTemplate As String, mode As Integer)
         'mode -1 write a new template  'mode vbYes replace an old one.
-        Dim x As New IO.StreamReader(LastJKL)
-        Dim jklData As String = x.ReadToEnd
+        Dim rd As New IO.StreamReader(LastJKL)
+        Dim jklData As String = rd.ReadToEnd
         ' The reader must be closed before the StreamWriter on the same path opens and truncates
         ' it.
-        x.Close()
+        rd.Close()
 
         ' The first field is the template name used to find the line to replace.
         Dim tplName As String = SplitSingleTemplate(newTemplate)(0)
@@ -178,11 +178,11 @@ Module TemplateWrite
             jklData = revisedData
         End If
 
-        Using q As New IO.StreamWriter(LastJKL)
+        Using wr As New IO.StreamWriter(LastJKL)
             ' Each line is rewritten with WriteLine, so the file ends with a line break.
-            Dim finality As String() = jklData.Split(delimiter, StringSplitOptions.RemoveEmptyEntries)
-            For i As Integer = 0 To finality.Count - 1
-                q.WriteLine(finality(i))
+            Dim lines As String() = jklData.Split(delimiter, StringSplitOptions.RemoveEmptyEntries)
+            For i As Integer = 0 To lines.Count - 1
+                wr.WriteLine(lines(i))
             Next
         End Using
     End Sub
